@@ -144,7 +144,7 @@ Partial Class Form1
         'OleDbConnection1
         '
         Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Password="""";User ID=Admin;Data Source=C:\Prog" & _
-        "ram\SB Lorbenor\Odal\Odal.mdb;Mode=Share Deny None;Extended Properties="""";Jet " & _
+        "ram\Exempelbolaget\Odal\Odal.mdb;Mode=Share Deny None;Extended Properties="""";Jet " & _
         "OLEDB:System database="""";Jet OLEDB:Registry Path="""";Jet OLEDB:Database Password" & _
         "="""";Jet OLEDB:Engine Type=5;Jet OLEDB:Database Locking Mode=1;Jet OLEDB:Global P" & _
         "artial Bulk Ops=2;Jet OLEDB:Global Bulk Transactions=1;Jet OLEDB:New Database Pas" & _
