@@ -2,9 +2,6 @@
 ' The .mdb file is an SQLite database: every statement, with its given SQL as written, goes to
 ' Mono.Data.Sqlite, which binds the ? parameters in order. Fill and Update are the framework's
 ' own DbDataAdapter work. Only the members that the program calls are here.
-Imports System.Data.Common
-Imports System.IO
-Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
 
@@ -141,7 +138,6 @@ Namespace Global.System.Data.OleDb
             OleDbType = dbType
             Me.Size = size
             Me.Direction = direction
-            Me.IsNullable = isNullable
             SourceColumn = srcColumn
             SourceVersion = srcVersion
             Me.Value = value
