@@ -2,13 +2,12 @@
 Public Class BudgetarTests
     Inherits Register
 
-    Private ReadOnly Window As Form1 = Shown(New Form1)
     Private ReadOnly Years As Form4
 
     Public Sub New()
         Seed("2026-12-01", "första")
         Window.Button5.PerformClick()
-        Years = Application.OpenForms.OfType(Of Form4).Single()
+        Years = Opened(Of Form4)()
     End Sub
 
     Private Function Comments(file As String) As Object()

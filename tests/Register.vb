@@ -10,12 +10,16 @@ Public MustInherit Class Register
     Protected Const Folder As String = "c:/program/exempelbolaget/Odal/"
     Private ReadOnly Before As String = IO.Directory.GetCurrentDirectory()
     Private ReadOnly Work As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+    ' Registrera as the program starts it, on that folder's register.
+    Protected ReadOnly Window As Form1
 
     Protected Sub New()
         Dim script As String = IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Odal.sql"))
         IO.Directory.CreateDirectory(IO.Path.Combine(Work, Folder))
         IO.Directory.SetCurrentDirectory(Work)
         Execute("Odal.mdb", script)
+        Window = New Form1
+        Window.Show()
     End Sub
 
     ' Runs SQL on a file in the register's folder, with the values as parameters.
@@ -57,9 +61,9 @@ Public MustInherit Class Register
         End Try
     End Sub
 
-    Protected Shared Function Shown(Of T As Form)(form As T) As T
-        form.Show()
-        Return form
+    ' The window that a click opened.
+    Protected Shared Function Opened(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T).Single()
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -2,8 +2,6 @@
 Public Class RegistreraTests
     Inherits Register
 
-    Private ReadOnly Window As Form1 = Shown(New Form1)
-
     Private ReadOnly Property Grid As DataTable
         Get
             Return CType(Window.DataGrid1.DataSource, DataTable)

@@ -2,12 +2,6 @@
 Public Class WindowsTests
     Inherits Register
 
-    Private ReadOnly Window As Form1 = Shown(New Form1)
-
-    Private Shared Function Opened(Of T As Form)() As T
-        Return Application.OpenForms.OfType(Of T).Single()
-    End Function
-
     <Fact>
     Public Sub RapportListsTheRegister()
         Seed("2026-12-01", "första")
@@ -28,7 +22,8 @@ Public Class WindowsTests
         users.Dispose()
 
         Assert.Equal("Anna", Query("Odal.mdb", "SELECT Namn FROM Användare").Rows(0)(0))
-        Dim again As Form5 = Shown(New Form5)
+        Dim again As New Form5
+        again.Show()
         again.Button1.PerformClick()
         Assert.Equal("Anna", again.DataTable1.Rows(0)("Namn"))
     End Sub
