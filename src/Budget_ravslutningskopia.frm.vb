@@ -26,19 +26,23 @@ Public Class Form4
         ' is archived and a different one is emptied.
         FromPath = "c:\program\exempelbolaget\Odal\Odal.mdb"
         ToPath = "c:\program\exempelbolaget\Odal\Odal2006.mdb"
-        ' FileCopy overwrites an existing Odal2006.mdb. A second click therefore replaces the
-        ' archive with the live file as it is now, whose table the first click already emptied.
-        FileCopy(FromPath, ToPath)
+        ' File.Copy throws if Odal2006.mdb already exists, so a second click leaves the archive
+        ' and the register as they are.
+        File.Copy(FromPath, ToPath)
         OleDbConnection1.Open()
-        OleDbCommand1.ExecuteNonQuery()
-        OleDbConnection1.Close()
-        OleDbConnection1.Open()
-        ' DELETE FROM Odal removes every row of the register table in the live file. It runs only
-        ' after FileCopy has returned, because an exception from the copy leaves the handler
-        ' before this point. Rows are therefore never deleted unless the archive file was written
-        ' first.
-        OleDbCommand2.ExecuteNonQuery()
-        OleDbConnection1.Close()
+        Try
+            OleDbCommand1.ExecuteNonQuery()
+            OleDbConnection1.Close()
+            OleDbConnection1.Open()
+            ' DELETE FROM Odal removes every row of the register table in the live file. It runs only
+            ' after File.Copy has returned, because an exception from the copy leaves the handler
+            ' before this point. Rows are therefore never deleted unless the archive file was written
+            ' first.
+            OleDbCommand2.ExecuteNonQuery()
+        Finally
+            ' Closed also when a command throws, so that the next click can open it again.
+            OleDbConnection1.Close()
+        End Try
         ' This line is reached only when the copy and both commands finished without an exception,
         ' so the message means the archive was written and the table emptied.
         MessageBox.Show("Databasen är kopierad")
@@ -49,13 +53,16 @@ Public Class Form4
         Dim ToPath As String
         FromPath = "c:\program\exempelbolaget\Odal\Odal.mdb"
         ToPath = "c:\program\exempelbolaget\Odal\Odal2007.mdb"
-        FileCopy(FromPath, ToPath)
+        File.Copy(FromPath, ToPath)
         OleDbConnection1.Open()
-        OleDbCommand1.ExecuteNonQuery()
-        OleDbConnection1.Close()
-        OleDbConnection1.Open()
-        OleDbCommand2.ExecuteNonQuery()
-        OleDbConnection1.Close()
+        Try
+            OleDbCommand1.ExecuteNonQuery()
+            OleDbConnection1.Close()
+            OleDbConnection1.Open()
+            OleDbCommand2.ExecuteNonQuery()
+        Finally
+            OleDbConnection1.Close()
+        End Try
         MessageBox.Show("Databasen är kopierad")
     End Sub
 
@@ -64,13 +71,16 @@ Public Class Form4
         Dim ToPath As String
         FromPath = "c:\program\exempelbolaget\Odal\Odal.mdb"
         ToPath = "c:\program\exempelbolaget\Odal\Odal2008.mdb"
-        FileCopy(FromPath, ToPath)
+        File.Copy(FromPath, ToPath)
         OleDbConnection1.Open()
-        OleDbCommand1.ExecuteNonQuery()
-        OleDbConnection1.Close()
-        OleDbConnection1.Open()
-        OleDbCommand2.ExecuteNonQuery()
-        OleDbConnection1.Close()
+        Try
+            OleDbCommand1.ExecuteNonQuery()
+            OleDbConnection1.Close()
+            OleDbConnection1.Open()
+            OleDbCommand2.ExecuteNonQuery()
+        Finally
+            OleDbConnection1.Close()
+        End Try
         MessageBox.Show("Databasen är kopierad")
     End Sub
 
@@ -79,13 +89,16 @@ Public Class Form4
         Dim ToPath As String
         FromPath = "c:\program\exempelbolaget\Odal\Odal.mdb"
         ToPath = "c:\program\exempelbolaget\Odal\Odal2009.mdb"
-        FileCopy(FromPath, ToPath)
+        File.Copy(FromPath, ToPath)
         OleDbConnection1.Open()
-        OleDbCommand1.ExecuteNonQuery()
-        OleDbConnection1.Close()
-        OleDbConnection1.Open()
-        OleDbCommand2.ExecuteNonQuery()
-        OleDbConnection1.Close()
+        Try
+            OleDbCommand1.ExecuteNonQuery()
+            OleDbConnection1.Close()
+            OleDbConnection1.Open()
+            OleDbCommand2.ExecuteNonQuery()
+        Finally
+            OleDbConnection1.Close()
+        End Try
         MessageBox.Show("Databasen är kopierad")
     End Sub
 
@@ -94,13 +107,16 @@ Public Class Form4
         Dim ToPath As String
         FromPath = "c:\program\exempelbolaget\Odal\Odal.mdb"
         ToPath = "c:\program\exempelbolaget\Odal\Odal2010.mdb"
-        FileCopy(FromPath, ToPath)
+        File.Copy(FromPath, ToPath)
         OleDbConnection1.Open()
-        OleDbCommand1.ExecuteNonQuery()
-        OleDbConnection1.Close()
-        OleDbConnection1.Open()
-        OleDbCommand2.ExecuteNonQuery()
-        OleDbConnection1.Close()
+        Try
+            OleDbCommand1.ExecuteNonQuery()
+            OleDbConnection1.Close()
+            OleDbConnection1.Open()
+            OleDbCommand2.ExecuteNonQuery()
+        Finally
+            OleDbConnection1.Close()
+        End Try
         MessageBox.Show("Databasen är kopierad")
     End Sub
 
@@ -109,13 +125,16 @@ Public Class Form4
         Dim ToPath As String
         FromPath = "c:\program\exempelbolaget\Odal\Odal.mdb"
         ToPath = "c:\program\exempelbolaget\Odal\Odal2011.mdb"
-        FileCopy(FromPath, ToPath)
+        File.Copy(FromPath, ToPath)
         OleDbConnection1.Open()
-        OleDbCommand1.ExecuteNonQuery()
-        OleDbConnection1.Close()
-        OleDbConnection1.Open()
-        OleDbCommand2.ExecuteNonQuery()
-        OleDbConnection1.Close()
+        Try
+            OleDbCommand1.ExecuteNonQuery()
+            OleDbConnection1.Close()
+            OleDbConnection1.Open()
+            OleDbCommand2.ExecuteNonQuery()
+        Finally
+            OleDbConnection1.Close()
+        End Try
         MessageBox.Show("Databasen är kopierad")
     End Sub
 
@@ -129,13 +148,16 @@ Public Class Form4
         Dim ToPath As String
         FromPath = "c:\program\exempelbolaget\Odal\Odal.mdb"
         ToPath = "c:\program\exempelbolaget\Odal\Odal2012.mdb"
-        FileCopy(FromPath, ToPath)
+        File.Copy(FromPath, ToPath)
         OleDbConnection1.Open()
-        OleDbCommand1.ExecuteNonQuery()
-        OleDbConnection1.Close()
-        OleDbConnection1.Open()
-        OleDbCommand2.ExecuteNonQuery()
-        OleDbConnection1.Close()
+        Try
+            OleDbCommand1.ExecuteNonQuery()
+            OleDbConnection1.Close()
+            OleDbConnection1.Open()
+            OleDbCommand2.ExecuteNonQuery()
+        Finally
+            OleDbConnection1.Close()
+        End Try
         MessageBox.Show("Databasen är kopierad")
     End Sub
 
@@ -144,13 +166,16 @@ Public Class Form4
         Dim ToPath As String
         FromPath = "c:\program\exempelbolaget\Odal\Odal.mdb"
         ToPath = "c:\program\exempelbolaget\Odal\Odal2013.mdb"
-        FileCopy(FromPath, ToPath)
+        File.Copy(FromPath, ToPath)
         OleDbConnection1.Open()
-        OleDbCommand1.ExecuteNonQuery()
-        OleDbConnection1.Close()
-        OleDbConnection1.Open()
-        OleDbCommand2.ExecuteNonQuery()
-        OleDbConnection1.Close()
+        Try
+            OleDbCommand1.ExecuteNonQuery()
+            OleDbConnection1.Close()
+            OleDbConnection1.Open()
+            OleDbCommand2.ExecuteNonQuery()
+        Finally
+            OleDbConnection1.Close()
+        End Try
         MessageBox.Show("Databasen är kopierad")
     End Sub
 
@@ -159,13 +184,16 @@ Public Class Form4
         Dim ToPath As String
         FromPath = "c:\program\exempelbolaget\Odal\Odal.mdb"
         ToPath = "c:\program\exempelbolaget\Odal\Odal2014.mdb"
-        FileCopy(FromPath, ToPath)
+        File.Copy(FromPath, ToPath)
         OleDbConnection1.Open()
-        OleDbCommand1.ExecuteNonQuery()
-        OleDbConnection1.Close()
-        OleDbConnection1.Open()
-        OleDbCommand2.ExecuteNonQuery()
-        OleDbConnection1.Close()
+        Try
+            OleDbCommand1.ExecuteNonQuery()
+            OleDbConnection1.Close()
+            OleDbConnection1.Open()
+            OleDbCommand2.ExecuteNonQuery()
+        Finally
+            OleDbConnection1.Close()
+        End Try
         MessageBox.Show("Databasen är kopierad")
     End Sub
 
@@ -174,13 +202,16 @@ Public Class Form4
         Dim ToPath As String
         FromPath = "c:\program\exempelbolaget\Odal\Odal.mdb"
         ToPath = "c:\program\exempelbolaget\Odal\Odal2015.mdb"
-        FileCopy(FromPath, ToPath)
+        File.Copy(FromPath, ToPath)
         OleDbConnection1.Open()
-        OleDbCommand1.ExecuteNonQuery()
-        OleDbConnection1.Close()
-        OleDbConnection1.Open()
-        OleDbCommand2.ExecuteNonQuery()
-        OleDbConnection1.Close()
+        Try
+            OleDbCommand1.ExecuteNonQuery()
+            OleDbConnection1.Close()
+            OleDbConnection1.Open()
+            OleDbCommand2.ExecuteNonQuery()
+        Finally
+            OleDbConnection1.Close()
+        End Try
         MessageBox.Show("Databasen är kopierad")
     End Sub
 
@@ -189,13 +220,16 @@ Public Class Form4
         Dim ToPath As String
         FromPath = "c:\program\exempelbolaget\Odal\Odal.mdb"
         ToPath = "c:\program\exempelbolaget\Odal\Odal2016.mdb"
-        FileCopy(FromPath, ToPath)
+        File.Copy(FromPath, ToPath)
         OleDbConnection1.Open()
-        OleDbCommand1.ExecuteNonQuery()
-        OleDbConnection1.Close()
-        OleDbConnection1.Open()
-        OleDbCommand2.ExecuteNonQuery()
-        OleDbConnection1.Close()
+        Try
+            OleDbCommand1.ExecuteNonQuery()
+            OleDbConnection1.Close()
+            OleDbConnection1.Open()
+            OleDbCommand2.ExecuteNonQuery()
+        Finally
+            OleDbConnection1.Close()
+        End Try
         MessageBox.Show("Databasen är kopierad")
     End Sub
 
@@ -204,13 +238,16 @@ Public Class Form4
         Dim ToPath As String
         FromPath = "c:\program\exempelbolaget\Odal\Odal.mdb"
         ToPath = "c:\program\exempelbolaget\Odal\Odal2017.mdb"
-        FileCopy(FromPath, ToPath)
+        File.Copy(FromPath, ToPath)
         OleDbConnection1.Open()
-        OleDbCommand1.ExecuteNonQuery()
-        OleDbConnection1.Close()
-        OleDbConnection1.Open()
-        OleDbCommand2.ExecuteNonQuery()
-        OleDbConnection1.Close()
+        Try
+            OleDbCommand1.ExecuteNonQuery()
+            OleDbConnection1.Close()
+            OleDbConnection1.Open()
+            OleDbCommand2.ExecuteNonQuery()
+        Finally
+            OleDbConnection1.Close()
+        End Try
         MessageBox.Show("Databasen är kopierad")
     End Sub
 

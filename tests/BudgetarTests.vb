@@ -25,6 +25,17 @@ Public Class BudgetarTests
     End Sub
 
     <Fact>
+    Public Sub YearButtonLeavesAnExistingArchiveAndTheRegisterAsTheyAre()
+        ClickAndClose(Years.Button6)
+        Seed("2026-12-02", "andra")
+
+        Assert.Throws(Of IO.IOException)(Sub() ClickAndClose(Years.Button6))
+
+        Assert.Equal({"första"}, Comments("Odal2008.mdb"))
+        Assert.Equal({"andra"}, Comments("Odal.mdb"))
+    End Sub
+
+    <Fact>
     Public Sub AterstallBringsTheYearBack()
         ClickAndClose(Years.Button6)
 
