@@ -34,10 +34,10 @@ Public Class Form4
             OleDbCommand1.ExecuteNonQuery()
             OleDbConnection1.Close()
             OleDbConnection1.Open()
-            ' DELETE FROM Odal removes every row of the register table in the live file. It runs only
-            ' after File.Copy has returned, because an exception from the copy leaves the handler
-            ' before this point. Rows are therefore never deleted unless the archive file was written
-            ' first.
+            ' DELETE FROM Odal removes every row of the register table in the live file. It runs
+            ' only after File.Copy has returned, because an exception from the copy leaves the
+            ' handler before this point. Rows are therefore never deleted unless the archive file
+            ' was written first.
             OleDbCommand2.ExecuteNonQuery()
         Finally
             ' Closed also when a command throws, so that the next click can open it again.
